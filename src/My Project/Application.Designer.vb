@@ -1,6 +1,6 @@
 Namespace My
 
-    'REMARQUE : ce fichier est généré automatiquement ; ne le modifiez pas directement.
+    'Le programme démarre sur la fenêtre principale, Frm_Main.
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
