@@ -26,6 +26,13 @@ Public Class Frm_Rotate
         NewVal = CInt(TextBox1.Text)
         ' The same text is the fixed angle and, with Increment checked, the step.
         IncVal = CInt(TextBox1.Text)
+        ' The fixed angle is wrapped into -180..180 before the first row, so that every row gets the same angle.
+        Do While (NewVal > 180)
+            NewVal = NewVal - 360
+        Loop
+        Do While (NewVal < -180)
+            NewVal = NewVal + 360
+        Loop
 
         If (Not CkBox_same.Checked) Then
 

@@ -50,6 +50,8 @@ Public Class FormsTests
 
         Rotate(Frm, "45", 0, False, False)
         Assert.Equal(New Object() {45, 45, 33, 45, 45, 45}, Column(Frm, 6))
+        Rotate(Frm, "200", 0, False, False)
+        Assert.Equal(New Object() {-160, -160, 33, -160, -160, -160}, Column(Frm, 6))
 
         Rotate(Frm, "50", 0, True, False)
         Assert.Equal(New Object() {0, 50, 33, 100, 150, -160}, Column(Frm, 6))
