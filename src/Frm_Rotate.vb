@@ -16,7 +16,7 @@ Public Class Frm_Rotate
         Me.Close()
     End Sub
 
-    Private Sub Btn_Apply1_Click(sender As Object, e As EventArgs) Handles Btn_Apply.Click
+    Private Sub Btn_Apply_Click(sender As Object, e As EventArgs) Handles Btn_Apply.Click
         Dim NewVal As Integer
         Dim IncVal As Integer
         Dim row As DataGridViewRow
