@@ -26,37 +26,37 @@ Public Class Frm_PatternValue
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
         Dim j As Integer
-        Dim str As String
-        Dim num3 As Integer
-        Dim num As Integer
+        Dim CurveName As String
+        Dim SeriesNum As Integer
+        Dim CurveNum As Integer
         DGV_H.Columns.Item(0).Name = "Angle"
         If (DGV_H.Rows.Count > 1) Then
             DGV_H.Rows.Clear()
         End If
-        num = 1
-        Do While (num <= Frm_Main.MaListeDeCourbe.Count)
-            str = CStr(Frm_Main.DataGridView1.Rows.Item(Frm_Main.MaListeDeCourbe.Item(num - 1)).Cells.Item(1).Value)
-            DGV_H.Columns.Item(num).Name = str
-            If (DirectCast(sender, ComboBox).SelectedIndex = 0) Then
+        CurveNum = 1
+        Do While (CurveNum <= Frm_Main.MaListeDeCourbe.Count)
+            CurveName = CStr(Frm_Main.DataGridView1.Rows.Item(Frm_Main.MaListeDeCourbe.Item(CurveNum - 1)).Cells.Item(1).Value)
+            DGV_H.Columns.Item(CurveNum).Name = CurveName
+            If (ComboBox1.SelectedIndex = 0) Then
                 ' There are two series per curve, H then V, so curve 3 reads series 4 for H and 5
                 ' for V.
-                num3 = (((num - 1) * 2) + 1)
+                SeriesNum = ((CurveNum - 1) * 2) + 1
             Else
-                num3 = (((num - 1) * 2) + 2)
+                SeriesNum = ((CurveNum - 1) * 2) + 2
             End If
 
             j = 1
-            Do While (j <= Frm_Main.PatternChart.Series.Item(CInt((num3 - 1))).Points.Count)
-                If (num = 1) Then
+            Do While (j <= Frm_Main.PatternChart.Series.Item(SeriesNum - 1).Points.Count)
+                If (CurveNum = 1) Then
                     ' The first curve adds one row per point, numbered from 1; later curves only
                     ' fill those rows, so none may have more points than the first.
-                    DGV_H.Rows.Add(New Object() {j, Frm_Main.PatternChart.Series.Item(CInt((num3 - 1))).Points.Item(CInt((j - 1))).YValues(0)})
+                    DGV_H.Rows.Add(New Object() {j, Frm_Main.PatternChart.Series.Item(SeriesNum - 1).Points.Item(j - 1).YValues(0)})
                 Else
-                    DGV_H.Rows.Item((j - 1)).Cells.Item(num).Value = Frm_Main.PatternChart.Series.Item(CInt((num3 - 1))).Points.Item(CInt((j - 1))).YValues(0)
+                    DGV_H.Rows.Item(j - 1).Cells.Item(CurveNum).Value = Frm_Main.PatternChart.Series.Item(SeriesNum - 1).Points.Item(j - 1).YValues(0)
                 End If
-                j = (j + 1)
+                j = j + 1
             Loop
-            num = (num + 1)
+            CurveNum = CurveNum + 1
         Loop
     End Sub
 
