@@ -108,7 +108,7 @@ Public Class Frm_Rotate
                     End If
 
                 Next
-                i = (i + 1)
+                i = i + 1
             Loop
 
         End If
